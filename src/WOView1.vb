@@ -1,0 +1,50 @@
+Public Class WOView1
+    Public Property WOHId As Integer
+
+    Public Property AssemLineId As Integer?
+    Public Property OrderLineId As Integer?
+
+    Public Property WOSubmitDate As Date
+    Public Property RequestedById As Integer
+
+
+    Public Property PriorityId As Integer
+    Public Property WOComments As String
+
+    Public Property WOReasonCode As Long?
+
+    Public Property ASPId As Integer?
+
+    Public Property WOSkipNest As Boolean?
+
+    Public Property WOPartsId As Integer
+
+    Public Property PartTypeId As Integer?
+
+    Public Property PartAttrComp As Long?
+
+    Public Property PartNumber As String
+    Public Property PartQuantity As Integer
+
+    Public Property PartSectionId As Integer?
+    Public Property PartWorkCell As String
+
+    Public Property PriorityDesc As String
+
+    Public Property AssocId As Integer?
+
+    ''' <summary>
+    ''' Non-nullable, so an unset instance holds Date.MinValue rather than Nothing.
+    ''' </summary>
+    Public Property PartECNDate As Date
+    Public Property PartDueDate As Date
+    ''' <summary>
+    ''' These four may be Nothing; check HasValue before comparing or formatting them.
+    ''' </summary>
+    Public Property PartNestDate As Date?
+    Public Property PartDelvFabDate As Date?
+    Public Property PartCompDate As Date?
+    Public Property PartFinalDelvDate As Date?
+
+    Public Property PartOrderTrk As String
+End Class
