@@ -3,15 +3,12 @@ Imports System.Data.Objects.DataClasses
 Imports System.Runtime.Serialization
 
 
-<EdmEntityTypeAttribute(NamespaceName:="SE0085VMSModel", Name:="CAEffective")>  _
-<Serializable()>  _
-<DataContractAttribute(IsReference:=true)>  _
 Partial Public Class CAEffective
     Inherits EntityObject
     
     ''' <summary>
-    ''' CAEffective is keyed by the pair CorrActId and CAEffectiveId, so the same CAEffectiveId
-    ''' may appear under different actions. Date is a value type, so an entity whose date is
+    ''' CAEffective is keyed by CAEffectId (CAEffective.vb) with CorrActId and CAEffectiveId, so the
+    ''' same CAEffectiveId may appear under different actions. Date is a value type, so an entity whose date is
     ''' never assigned holds Date's default value, not Nothing.
     ''' </summary>
     <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false)>  _
@@ -105,39 +102,4 @@ Partial Public Class CAEffective
     End Sub
     Partial Private Sub OnCAEffectiveIdChanged
     End Sub
-    
-    ''' <summary>
-    ''' XmlIgnore and SoapIgnore keep the action out of XML and SOAP output. There it would loop
-    ''' back through the action's CAEffectives collection. The data contract, marked
-    ''' IsReference, can carry that cycle.
-    ''' </summary>
-    <EdmRelationshipNavigationPropertyAttribute("SE0085VMSModel", "FK_CAEffective_CorrectiveAction", "CorrectiveAction")>  _
-    <System.Xml.Serialization.XmlIgnoreAttribute(),  _
-     System.Xml.Serialization.SoapIgnoreAttribute(),  _
-     DataMemberAttribute()>  _
-    Public Property CorrectiveAction As CorrectiveAction
-        Get
-            ' Value is Nothing unless the related action has been loaded or attached.
-            ' Assigning Nothing through this property removes the link.
-            Return CType(Me,IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of CorrectiveAction)("SE0085VMSModel.FK_CAEffective_CorrectiveAction", "CorrectiveAction").Value
-        End Get
-        Set
-            CType(Me,IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of CorrectiveAction)("SE0085VMSModel.FK_CAEffective_CorrectiveAction", "CorrectiveAction").Value = value
-        End Set
-    End Property
-    
-    <BrowsableAttribute(false),  _
-     DataMemberAttribute()>  _
-    Public Property CorrectiveActionReference As EntityReference(Of CorrectiveAction)
-        Get
-            Return CType(Me,IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of CorrectiveAction)("SE0085VMSModel.FK_CAEffective_CorrectiveAction", "CorrectiveAction")
-        End Get
-        Set
-            ' Nothing is ignored here, so this setter can never clear the link. Clear it
-            ' through CorrectiveAction instead.
-            If (Not (value) Is Nothing) Then
-                CType(Me,IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of CorrectiveAction)("SE0085VMSModel.FK_CAEffective_CorrectiveAction", "CorrectiveAction", value)
-            End If
-        End Set
-    End Property
 End Class

@@ -14,7 +14,7 @@ Imports System.Xml.Serialization
 <Serializable(),  _
  EdmEntityTypeAttribute(NamespaceName:="SE0085VMSModel", Name:="CAEffective"),  _
  DataContractAttribute(IsReference:=true)>  _
-Public Class CAEffective
+Partial Public Class CAEffective
     Inherits Global.System.Data.Objects.DataClasses.EntityObject
     
     Private _CAEffectId As Integer
@@ -39,8 +39,8 @@ Public Class CAEffective
     Private _CAEffectHistory As String
     
     ''' <summary>
-    ''' The key and CAEffectRv are the only non-nullable columns, so they are the only
-    ''' arguments. Every date, text and code field starts as Nothing.
+    ''' Takes CAEffectId and CAEffectRv only. The other key members and the non-nullable
+    ''' CAEffectiveDate and CAEffectiveReason (CAEffective.2.vb) are set by the caller.
     ''' </summary>
     Public Shared Function CreateCAEffective(ByVal cAEffectId As Integer, ByVal cAEffectRv() As Byte) As CAEffective
         Dim effective As CAEffective = New CAEffective()

@@ -5,14 +5,14 @@ Public Enum emDataSource
     SQLEXPRESS01
 End Enum
 Public Enum emInitCatalog
-    SE0085CT
-    SE0085WO
-    SE0085QMS
-    SE0085VMS
+    SECT01
+    SEWO01
+    SQMS01
+    SEVMS01
 End Enum
 Public Enum emDataEntity
-    SECommonTables
-    SEWalkOut
-    SEQMS
-    SEVMS
+    emSECT01
+    emSEWO01
+    emSEQMS01
+    emSEVMS01
 End Enum
