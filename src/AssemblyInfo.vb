@@ -28,3 +28,5 @@ Imports System.Runtime.InteropServices
 
 <Assembly: AssemblyVersion("1.0.0.1")> 
 <Assembly: AssemblyFileVersion("1.0.0.1")> 
+
+<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("ObjectContextTests")>
