@@ -41,6 +41,17 @@ Public Class RegistryTests
         Assert.Equal("host9\INST9", loaded.SQLServer)
     End Sub
 
+    <Fact>
+    Public Sub AnEmptySavedValueLeavesTheDefault()
+        Dim saved As New lcRegistryCntldB01(_plant)
+        saved.dbServer = ""
+        saved.SaveConfiguration()
+        Dim loaded As New lcRegistryCntldB01(_plant)
+        loaded.LoadConfiguration()
+        Assert.Equal("SQLEXPRESS", loaded.dbServer)
+        Assert.Equal("dbhost01.example", loaded.dbComputerName)
+    End Sub
+
     <Theory>
     <InlineData(Nothing)>
     <InlineData("")>
