@@ -12,16 +12,19 @@ Public Class CTDbContextTests
         Dim app As New AppList() With {.AppAbbrv = "VMS", .AppName = "Quality", .AppValue = 3}
         app.AssocUserPrivs.Add(New AssocUserPriv() With {.AssocId = 11, .UserPriv01 = 1})
         app.AssocUserPrivs.Add(New AssocUserPriv() With {.AssocId = 12, .UserPriv01 = 2})
+        Dim line = AssemblyLine.CreateAssemblyLine(0, "SWBD", "Switchboards")
         Using context As New SE0085CTEntities1()
             context.AppLists.Add(app)
-            context.AssemblyLines.Add(AssemblyLine.CreateAssemblyLine(0, "SWBD", "Switchboards"))
-            Assert.Equal(4, context.SaveChanges())
+            context.AssemblyLines.Add(line)
+            context.ProdKPIGates.Add(New ProdKPIGate() With {.KPIGateName = "G1", .AssemblyLine = line})
+            Assert.Equal(5, context.SaveChanges())
         End Using
         Using context As New SE0085CTEntities1()
             Dim read = context.AppLists.Include("AssocUserPrivs").Single()
             Assert.Equal({11, 12}, read.AssocUserPrivs.Select(Function(p) p.AssocId).OrderBy(Function(a) a))
             Assert.All(read.AssocUserPrivs, Sub(p) Assert.Equal(read.AppId, p.AppId))
             Assert.Equal("Switchboards", context.AssemblyLines.Single(Function(l) l.AssemLineAbbrv.StartsWith("SW")).AssemLineName)
+            Assert.Equal("Switchboards", context.ProdKPIGates.Include("AssemblyLine").Single().AssemblyLine.AssemLineName)
         End Using
     End Sub
 End Class
@@ -47,7 +50,7 @@ Public Class WODbContextTests
             Dim header = context.WOHeaders.Single()
             Dim rack = context.Delv2Racks.Include("Delv2RackAssigned").Single()
             Assert.Equal(2, rack.Delv2RackAssigned.Count)
-            Assert.All(rack.Delv2RackAssigned, Sub(a) Assert.Equal(header.WOHId, a.WOHId))
+            Assert.All(rack.Delv2RackAssigned, Sub(a) Assert.Same(header, a.WOHeader))
         End Using
     End Sub
 End Class
