@@ -211,6 +211,7 @@ Friend Class icDataConnection
 
                 Case emDataEntity.emSEQMS01
                 Case emDataEntity.emSEVMS01
+                    dbConnectionBuild04()
             End Select
         End If
     End Sub
@@ -344,14 +345,20 @@ Public Class lcRegistryCntldB01
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\MibeRen", True)
         Regkey1 = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software", True)
         If key Is Nothing Then
-            Regkey1.CreateSubKey("MibeRen")
+            Regkey1.CreateSubKey("MibeRen").Close()
+        Else
+            key.Close()
         End If
+        If Not Regkey1 Is Nothing Then Regkey1.Close()
         'Create Plant Code Registry Key If Missing
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\MibeRen\" & _Plant, True)
         Regkey1 = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\MibeRen", True)
         If key Is Nothing Then
-            Regkey1.CreateSubKey("" & _Plant)
+            Regkey1.CreateSubKey("" & _Plant).Close()
+        Else
+            key.Close()
         End If
+        If Not Regkey1 Is Nothing Then Regkey1.Close()
     End Sub
 
     ''' <summary>
@@ -367,10 +374,14 @@ Public Class lcRegistryCntldB01
         If key Is Nothing Then
             'Create Missing Key
             InitRegistry()
+        Else
+            key.Close()
         End If
+        If Not Regkey1 Is Nothing Then Regkey1.Close()
         'Set Key Values
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\MibeRen\" & _Plant, True)
         Regkey1 = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\MibeRen", True)
+        If Not Regkey1 Is Nothing Then Regkey1.Close()
         If key Is Nothing Then
             ' The method returns without writing if the key still cannot be opened after
             ' InitRegistry.
@@ -378,18 +389,22 @@ Public Class lcRegistryCntldB01
         End If
 
         'Set Values If Missing or Different
+        key.Close()
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\MibeRen\" & _Plant, True)
         If Not (key.GetValue("dbServerIP") = _dbComputerName) Then
             key.SetValue("dbServerIP", _dbComputerName)
         End If
+        key.Close()
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\MibeRen\" & _Plant, True)
         If Not (key.GetValue("dbServerInst") = _dbServer) Then
             key.SetValue("dbServerInst", _dbServer)
         End If
+        key.Close()
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\MibeRen\" & _Plant, True)
         If Not (key.GetValue("dbCatalog") = _dbCatalog) Then
             key.SetValue("dbCatalog", _dbCatalog)
         End If
+        key.Close()
 
     End Sub
 
@@ -432,6 +447,7 @@ Public Class lcRegistryCntldB01
                 _dbCatalog = lcDBCatalog
             End If
         End If
+        key.Close()
     End Sub
 
     ''' <summary>
@@ -450,6 +466,7 @@ Public Class lcRegistryCntldB01
                     returnValue = True
                 End If
             End If
+            key.Close()
         End If
         Return returnValue
     End Function
