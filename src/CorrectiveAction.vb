@@ -55,7 +55,7 @@ Partial Public Class CorrectiveAction
             ' ReportPropertyChanging precedes the assignment so change tracking captures the
             ' original bytes.
             Me.ReportPropertyChanging("CorrActRv")
-            Me._CorrActRv = StructuralObject.SetValidValue(value,true)
+            Me._CorrActRv = StructuralObject.SetValidValue(value,false)
             Me.ReportPropertyChanged("CorrActRv")
             Me.OnCorrActRvChanged
         End Set
