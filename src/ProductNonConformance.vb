@@ -75,7 +75,7 @@ Public Class ProductNonConformance
             ' when the same value is assigned again. Any assignment therefore marks the
             ' property modified once the entity is tracked.
             ReportPropertyChanging("NonConfRv")
-            _NonConfRv = StructuralObject.SetValidValue(Value, True)
+            _NonConfRv = StructuralObject.SetValidValue(Value, False)
             ReportPropertyChanged("NonConfRv")
         End Set
     End Property
