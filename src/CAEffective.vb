@@ -76,7 +76,7 @@ Partial Public Class CAEffective
             ' This setter raises change events on every assignment, so even an equal array is
             ' reported to the context as a change.
             Me.ReportPropertyChanging("CAEffectRv")
-            Me._CAEffectRv = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            Me._CAEffectRv = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
             Me.ReportPropertyChanged("CAEffectRv")
         End Set
     End Property

@@ -395,7 +395,7 @@ Public Class PVNonRtVw
         Set(ByVal value As Byte())
             If Not StructuralObject.BinaryEquals(Me._NonConfRv, value) Then
                 Me.ReportPropertyChanging("NonConfRv")
-                Me._NonConfRv = StructuralObject.SetValidValue(value, True)
+                Me._NonConfRv = StructuralObject.SetValidValue(value, False)
                 Me.ReportPropertyChanged("NonConfRv")
             End If
         End Set

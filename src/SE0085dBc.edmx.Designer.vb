@@ -373,7 +373,7 @@ Public Class PVNonConfVw
         Set
             If Not StructuralObject.BinaryEquals(Me._NonConfRv, value) Then
                 Me.ReportPropertyChanging("NonConfRv")
-                Me._NonConfRv = StructuralObject.SetValidValue(value, true)
+                Me._NonConfRv = StructuralObject.SetValidValue(value, false)
                 Me.ReportPropertyChanged("NonConfRv")
             End If
         End Set
