@@ -79,7 +79,7 @@ Public Class VMSContextTests
     End Sub
 
     <Fact>
-    Public Sub ActionWithEffectivenessAndNonConformanceWithSeverityAreReadBack()
+    Public Sub ActionWithEffectivenessAndNonConformanceWithSeverityAreReadBackAndARowVersionRefusesNothing()
         Dim action = CorrectiveAction.CreateCorrectiveAction(0, New Byte(7) {})
         Dim effective = CAEffective.CreateCAEffective(1, New Byte(7) {})
         effective.CAEffectiveId = 2
@@ -101,5 +101,6 @@ Public Class VMSContextTests
             Assert.Equal("Severe", context.ProductNonConformances.Include("SeverityRate").Single().SeverityRate.SeverityName)
             Assert.Equal("PN-3", context.AssyPartAssignVws.Single().AssyPartNum)
         End Using
+        Assert.Throws(Of ConstraintException)(Sub() action.CorrActRv = Nothing)
     End Sub
 End Class
