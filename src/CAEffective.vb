@@ -40,7 +40,7 @@ Partial Public Class CAEffective
     
     ''' <summary>
     ''' Takes CAEffectId and CAEffectRv only. The other key members and the non-nullable
-    ''' CAEffectiveDate and CAEffectiveReason (CAEffective.2.vb) are set by the caller.
+    ''' CAEffectiveDate and CAEffectiveReason (CAEffective.DateReasonAndKeys.vb) are set by the caller.
     ''' </summary>
     Public Shared Function CreateCAEffective(ByVal cAEffectId As Integer, ByVal cAEffectRv() As Byte) As CAEffective
         Dim effective As CAEffective = New CAEffective()
