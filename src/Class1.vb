@@ -354,7 +354,7 @@ Public Class lcRegistryCntldB01
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\MibeRen\" & _Plant, True)
         Regkey1 = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\MibeRen", True)
         If key Is Nothing Then
-            Regkey1.CreateSubKey("" & _Plant).Close()
+            Regkey1.CreateSubKey(_Plant).Close()
         Else
             key.Close()
         End If
